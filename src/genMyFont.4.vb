@@ -1,0 +1,222 @@
+Imports System.Threading
+
+Partial Public Class genMyFont
+    Inherits System.Windows.Forms.Form
+
+    Dim pathSaved As String
+    Dim big5 As Boolean
+    Dim unicode As Boolean
+    Dim big5font As Integer
+    Dim unicodefont As Integer
+    Dim produceEnglish As Boolean
+
+    Private Sub previewBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previewBtn.Click
+        ' The grid size must already be set; cubeSize below is derived from it.
+        bmp = New Bitmap(resultSize, resultSize)
+        g = Graphics.FromImage(bmp)
+        ' Indexes must match the item order of renderingMethod. Any other index keeps the default
+        ' hint. The same mapping is repeated in produceBtn_Click.
+        Select Case renderingMethod.SelectedIndex
+            Case 0
+                g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
+            Case 1
+                g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAliasGridFit
+            Case 2
+                g.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
+            Case 3
+                g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixel
+            Case 4
+                g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
+        End Select
+        Dim cubeSize As Double
+
+        If checkBold.Checked = True Then
+            myFontStyle = FontStyle.Bold
+        Else
+            myFontStyle = FontStyle.Regular
+        End If
+
+        ' GraphicsUnit.World on a bitmap with no transform makes the size a pixel height, not
+        ' points; at 512 a cell is 32 pixels.
+        myFont = New Font(fontList.Text, Convert.ToSingle(fontSizePt.Value), myFontStyle, GraphicsUnit.World, 2)
+        myFontTrad = New Font(tradFontList.Text, Convert.ToSingle(fontSizePtTrad.Value), myFontStyle, GraphicsUnit.World, 2)
+        myFontUni = New Font(uniFontList.Text, Convert.ToSingle(fontSizePtUni.Value), myFontStyle, GraphicsUnit.World, 2)
+        myFontEng = New Font(fontListEng.Text, Convert.ToSingle(fontSizePtEng.Value), myFontStyle, GraphicsUnit.World, 2)
+
+        g.FillRectangle(brushBlack, 0, 0, resultSize, resultSize)
+        ' 512 / 16 = 32 and 256 / 16 = 16 pixels per cell.
+        cubeSize = resultSize / 16
+        Dim maxw As Integer = 0
+        If showEnglish.Checked = True Then
+            maxw = 0
+        Else
+            ' 94 - 16 = 78, so the preview shows page 0x4E (U+4E00 to U+4EFF); with showEnglish it
+            ' shows page 0 instead.
+            maxw = 94 - 16
+        End If
+        Dim p As Integer = 0
+        Dim q As Integer = 0
+        Dim strr As String = ""
+        Dim blockRaise As Integer = 0
+        ' Runs exactly one page, the one chosen above.
+        For h = maxw To maxw
+            For p = 0 To 15
+                For q = 0 To 15
+                    ' 19968 is 0x4E00 and 78 is 0x4E, so this is h * 256 + p * 16 + q. For
+                    ' example, h = 78, p = 1, q = 2 gives U+4E12, and h = 0, p = 4, q = 1 gives
+                    ' 65, "A".
+                    strr = ChrW(19968 + (h - 78) * 256 + p * 16 + q)
+                    If h = 0 Then
+                        If strr = "{" Then
+                            ' The per-character offsets for these nine characters are added to the
+                            ' x position only.
+                            blockRaise = Convert.ToInt32(nud0.Value)
+                        ElseIf strr = "}" Then
+                            blockRaise = Convert.ToInt32(nud1.Value)
+                        ElseIf strr = "[" Then
+                            blockRaise = Convert.ToInt32(nud2.Value)
+                        ElseIf strr = "]" Then
+                            blockRaise = Convert.ToInt32(nud3.Value)
+                        ElseIf strr = "(" Then
+                            blockRaise = Convert.ToInt32(nud4.Value)
+                        ElseIf strr = ")" Then
+                            blockRaise = Convert.ToInt32(nud5.Value)
+                        ElseIf strr = "_" Then
+                            blockRaise = Convert.ToInt32(nud6.Value)
+                        ElseIf strr = "\" Then
+                            blockRaise = Convert.ToInt32(nud7.Value)
+                        ElseIf strr = "j" Then
+                            blockRaise = Convert.ToInt32(nud8.Value)
+                        Else
+                            blockRaise = 0
+                        End If
+                        If renderOnlyBasic.Checked = True Then
+                            ' Rows 2 to 7 are code points 0x20 to 0x7F, the printable ASCII range.
+                            If p >= 2 And p <= 7 Then
+                                g.DrawString(strr, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + blockRaise, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
+                            End If
+                        Else
+                            g.DrawString(strr, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + blockRaise, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
+                        End If
+                    Else
+                        ' GB2312 is tested first, so a character in both sets always uses the main
+                        ' font. BIG5 and other characters are drawn only when their box is checked
+                        ' and the font index is 0, 1 or 2.
+                        If IsGB2312(strr) Then 'GB2312
+                            g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
+                        ElseIf IsBIG5(strr) Then
+                            If charBIG5.Checked = True Then
+                                Select Case tradFontSel.SelectedIndex
+                                    Case 0
+                                        g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
+                                    Case 1
+                                        g.DrawString(strr, myFontTrad, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeTrad.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeTrad.Value), StringFormat.GenericTypographic)
+                                    Case 2
+                                        g.DrawString(strr, myFontUni, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeUni.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeUni.Value), StringFormat.GenericTypographic)
+                                End Select
+                            End If
+                        Else
+                            If charUnicode.Checked = True Then
+                                Select Case uniFontSel.SelectedIndex
+                                    Case 0
+                                        g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
+                                    Case 1
+                                        g.DrawString(strr, myFontTrad, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeTrad.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeTrad.Value), StringFormat.GenericTypographic)
+                                    Case 2
+                                        g.DrawString(strr, myFontUni, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeUni.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeUni.Value), StringFormat.GenericTypographic)
+                                End Select
+                            End If
+                        End If
+                    End If
+                Next
+            Next
+        Next
+        ' Only pixels exactly DimGray become transparent; the black fill is not that color.
+        bmp.MakeTransparent(Color.DimGray)
+        ' saveImage writes whatever this image holds, so a page must be drawn here before it is
+        ' saved.
+        resultpic.Image = bmp
+
+    End Sub
+
+    Private Sub size512_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles size512.CheckedChanged
+        resultSize = 512
+        resultpic.Size = New Size(512, 512)
+        resultpic.BackgroundImage = My.Resources._512_c
+    End Sub
+
+    Private Sub size256_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles size256.CheckedChanged
+        resultSize = 256
+        resultpic.Size = New Size(256, 256)
+        resultpic.BackgroundImage = My.Resources._256_c
+    End Sub
+
+    Private Sub produceBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles produceBtn.Click
+        ' Regenerates the preview first; answering No still leaves that preview in place.
+        previewBtn.PerformClick()
+        If MessageBox.Show("确定执行生成操作吗？" + vbCrLf + "（根据设定的不同生成所需时间也不同）", "生成字体", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+            Exit Sub
+        End If
+        ' Month, day, hour and minute only, so two runs in the same minute use the same folder.
+        ' CreateDirectory does nothing if the folder already exists.
+        pathSaved = "Minecraft字体_" + Now.Month.ToString + "-" + Now.Day.ToString + "-" + Now.Hour.ToString + "-" + Now.Minute.ToString + "\font\"
+        System.IO.Directory.CreateDirectory(Application.StartupPath + "\\" + pathSaved)
+        Select Case renderingMethod.SelectedIndex
+            Case 0
+                renderingType = System.Drawing.Text.TextRenderingHint.AntiAlias
+            Case 1
+                renderingType = System.Drawing.Text.TextRenderingHint.AntiAliasGridFit
+            Case 2
+                renderingType = System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
+            Case 3
+                renderingType = System.Drawing.Text.TextRenderingHint.SingleBitPerPixel
+            Case 4
+                renderingType = System.Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
+        End Select
+
+        If checkBold.Checked = True Then
+            myFontStyle = FontStyle.Bold
+        Else
+            myFontStyle = FontStyle.Regular
+        End If
+        myFont = New Font(fontList.Text, Convert.ToSingle(fontSizePt.Value), myFontStyle, GraphicsUnit.World)
+        myFontTrad = New Font(tradFontList.Text, Convert.ToSingle(fontSizePtTrad.Value), myFontStyle, GraphicsUnit.World, 2)
+        myFontUni = New Font(uniFontList.Text, Convert.ToSingle(fontSizePtUni.Value), myFontStyle, GraphicsUnit.World, 2)
+        myFontEng = New Font(fontListEng.Text, Convert.ToSingle(fontSizePtEng.Value), myFontStyle, GraphicsUnit.World, 2)
+        ' Four fifths of the main size, for example 20 gives 16, and always regular whatever the
+        ' bold box says.
+        succ = New Font(fontList.Text, Convert.ToSingle(fontSizePt.Value * 4 / 5), FontStyle.Regular, GraphicsUnit.World)
+        ' CheckState converts to True for both Checked and Indeterminate. These values are
+        ' captured before the threads start.
+        big5 = charBIG5.CheckState
+        unicode = charUnicode.CheckState
+        big5font = tradFontSel.SelectedIndex
+        unicodefont = uniFontSel.SelectedIndex
+        If renderOnlyBasic.Checked = True Then
+            renderOnlyB = True
+        Else
+            renderOnlyB = False
+        End If
+        If produceEnglish = True Then
+            Dim engThread = New Thread(AddressOf threadProduceEng)
+            engThread.Start()
+            ' Join blocks the UI thread until the ASCII page is done, so it finishes before the
+            ' page threads start.
+            engThread.Join()
+        End If
+        regionT = 48
+        Dim firstThread = New Thread(AddressOf threadProduce)
+
+        ' Not joined, so the handler returns while production continues.
+        firstThread.Start()
+    End Sub
+    Sub saveImage(ByVal isEng As Boolean)
+        If isEng Then
+            resultpic.Image.Save(Application.StartupPath + "\\" + pathSaved + "ascii.png", System.Drawing.Imaging.ImageFormat.Png)
+        Else
+            ' The page number is written in lowercase hex, for example 78 gives "4e".
+            resultpic.Image.Save(Application.StartupPath + "\\" + pathSaved + "unicode_page_" + regionT.ToString("X").ToLower + ".png", System.Drawing.Imaging.ImageFormat.Png)
+        End If
+
+    End Sub
+End Class
