@@ -6,8 +6,6 @@ Imports System.Drawing.Text
 Partial Public Class genMyFont
     Inherits System.Windows.Forms.Form
 
-    Dim StringFm As StringFormat
-
     Private Sub genMyFont_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim tProduce As New Thread(AddressOf threadProduce)
         tProduce.Interrupt()

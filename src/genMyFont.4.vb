@@ -3,13 +3,6 @@ Imports System.Threading
 Partial Public Class genMyFont
     Inherits System.Windows.Forms.Form
 
-    Dim pathSaved As String
-    Dim big5 As Boolean
-    Dim unicode As Boolean
-    Dim big5font As Integer
-    Dim unicodefont As Integer
-    Dim produceEnglish As Boolean
-
     Private Sub previewBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles previewBtn.Click
         ' The grid size must already be set; cubeSize below is derived from it.
         bmp = New Bitmap(resultSize, resultSize)
@@ -28,7 +21,6 @@ Partial Public Class genMyFont
             Case 4
                 g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
         End Select
-        Dim cubeSize As Double
 
         If checkBold.Checked = True Then
             myFontStyle = FontStyle.Bold
@@ -43,9 +35,6 @@ Partial Public Class genMyFont
         myFontUni = New Font(uniFontList.Text, Convert.ToSingle(fontSizePtUni.Value), myFontStyle, GraphicsUnit.World, 2)
         myFontEng = New Font(fontListEng.Text, Convert.ToSingle(fontSizePtEng.Value), myFontStyle, GraphicsUnit.World, 2)
 
-        g.FillRectangle(brushBlack, 0, 0, resultSize, resultSize)
-        ' 512 / 16 = 32 and 256 / 16 = 16 pixels per cell.
-        cubeSize = resultSize / 16
         Dim maxw As Integer = 0
         If showEnglish.Checked = True Then
             maxw = 0
@@ -54,11 +43,23 @@ Partial Public Class genMyFont
             ' shows page 0 instead.
             maxw = 94 - 16
         End If
+        drawPage(maxw, renderOnlyBasic.Checked, charBIG5.Checked, tradFontSel.SelectedIndex, charUnicode.Checked, uniFontSel.SelectedIndex)
+    End Sub
+
+    ''' <summary>
+    ''' Draws page maxw on g and bmp and shows it. The preview passes the state of its controls,
+    ''' the generating threads the values that produceBtn_Click captured.
+    ''' </summary>
+    Sub drawPage(ByVal maxw As Integer, ByVal onlyBasic As Boolean, ByVal drawBig5 As Boolean, ByVal big5Sel As Integer, ByVal drawUni As Boolean, ByVal uniSel As Integer)
+        Dim cubeSize As Double
+        g.FillRectangle(brushBlack, 0, 0, resultSize, resultSize)
+        ' 512 / 16 = 32 and 256 / 16 = 16 pixels per cell.
+        cubeSize = resultSize / 16
         Dim p As Integer = 0
         Dim q As Integer = 0
         Dim strr As String = ""
         Dim blockRaise As Integer = 0
-        ' Runs exactly one page, the one chosen above.
+        ' Runs exactly one page, the one passed in.
         For h = maxw To maxw
             For p = 0 To 15
                 For q = 0 To 15
@@ -90,7 +91,7 @@ Partial Public Class genMyFont
                         Else
                             blockRaise = 0
                         End If
-                        If renderOnlyBasic.Checked = True Then
+                        If onlyBasic = True Then
                             ' Rows 2 to 7 are code points 0x20 to 0x7F, the printable ASCII range.
                             If p >= 2 And p <= 7 Then
                                 g.DrawString(strr, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + blockRaise, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
@@ -105,8 +106,8 @@ Partial Public Class genMyFont
                         If IsGB2312(strr) Then 'GB2312
                             g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
                         ElseIf IsBIG5(strr) Then
-                            If charBIG5.Checked = True Then
-                                Select Case tradFontSel.SelectedIndex
+                            If drawBig5 = True Then
+                                Select Case big5Sel
                                     Case 0
                                         g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
                                     Case 1
@@ -116,8 +117,8 @@ Partial Public Class genMyFont
                                 End Select
                             End If
                         Else
-                            If charUnicode.Checked = True Then
-                                Select Case uniFontSel.SelectedIndex
+                            If drawUni = True Then
+                                Select Case uniSel
                                     Case 0
                                         g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
                                     Case 1
@@ -139,6 +140,35 @@ Partial Public Class genMyFont
 
     End Sub
 
+    ''' <summary>
+    ''' Redraws the preview as previewBtn does, once setup is over. PerformClick would do nothing
+    ''' before the window is shown.
+    ''' </summary>
+    Sub performBtnClick()
+        If loaded Then
+            previewBtn_Click(previewBtn, EventArgs.Empty)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' True when the character has a GB2312 code: two bytes, both in A1-FE. Code page 936 is GBK,
+    ''' which also encodes characters outside GB2312, so the bytes are checked too.
+    ''' </summary>
+    Function IsGB2312(ByVal strr As String) As Boolean
+        Dim gbk As System.Text.Encoding = System.Text.Encoding.GetEncoding(936)
+        Dim code() As Byte = gbk.GetBytes(strr)
+        Return code.Length = 2 AndAlso gbk.GetString(code) = strr AndAlso code(0) >= &HA1 AndAlso code(0) <= &HFE AndAlso code(1) >= &HA1 AndAlso code(1) <= &HFE
+    End Function
+
+    ''' <summary>
+    ''' True when the character has a two-byte Big5 code that decodes back to it.
+    ''' </summary>
+    Function IsBIG5(ByVal strr As String) As Boolean
+        Dim big5Code As System.Text.Encoding = System.Text.Encoding.GetEncoding(950)
+        Dim code() As Byte = big5Code.GetBytes(strr)
+        Return code.Length = 2 AndAlso big5Code.GetString(code) = strr
+    End Function
+
     Private Sub size512_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles size512.CheckedChanged
         resultSize = 512
         resultpic.Size = New Size(512, 512)
@@ -159,8 +189,8 @@ Partial Public Class genMyFont
         End If
         ' Month, day, hour and minute only, so two runs in the same minute use the same folder.
         ' CreateDirectory does nothing if the folder already exists.
-        pathSaved = "Minecraft字体_" + Now.Month.ToString + "-" + Now.Day.ToString + "-" + Now.Hour.ToString + "-" + Now.Minute.ToString + "\font\"
-        System.IO.Directory.CreateDirectory(Application.StartupPath + "\\" + pathSaved)
+        pathSaved = "Minecraft字体_" + Now.Month.ToString + "-" + Now.Day.ToString + "-" + Now.Hour.ToString + "-" + Now.Minute.ToString + "/font/"
+        System.IO.Directory.CreateDirectory(Application.StartupPath + "/" + pathSaved)
         Select Case renderingMethod.SelectedIndex
             Case 0
                 renderingType = System.Drawing.Text.TextRenderingHint.AntiAlias
@@ -210,12 +240,43 @@ Partial Public Class genMyFont
         ' Not joined, so the handler returns while production continues.
         firstThread.Start()
     End Sub
+
+    ''' <summary>
+    ''' Draws page h on a new bitmap with the captured values, shows it and saves it; page 0 is the
+    ''' English page, ascii.png.
+    ''' </summary>
+    Sub producePage(ByVal h As Integer)
+        bmp = New Bitmap(resultSize, resultSize)
+        g = Graphics.FromImage(bmp)
+        g.TextRenderingHint = renderingType
+        drawPage(h, renderOnlyB, big5, big5font, unicode, unicodefont)
+        saveImage(h = 0)
+    End Sub
+
+    Sub threadProduceEng()
+        producePage(0)
+    End Sub
+
+    ''' <summary>
+    ''' Draws and saves the pages from regionT through 0xFF, one after another, then tells in the
+    ''' preview that generation is done.
+    ''' </summary>
+    Sub threadProduce()
+        Do While regionT <= 255
+            producePage(regionT)
+            regionT += 1
+        Loop
+        bmp = New Bitmap(resultSize, resultSize)
+        g = Graphics.FromImage(bmp)
+        g.DrawString("生成完毕", succ, brushWhite, 0, 0)
+        resultpic.Image = bmp
+    End Sub
     Sub saveImage(ByVal isEng As Boolean)
         If isEng Then
-            resultpic.Image.Save(Application.StartupPath + "\\" + pathSaved + "ascii.png", System.Drawing.Imaging.ImageFormat.Png)
+            resultpic.Image.Save(Application.StartupPath + "/" + pathSaved + "ascii.png", System.Drawing.Imaging.ImageFormat.Png)
         Else
             ' The page number is written in lowercase hex, for example 78 gives "4e".
-            resultpic.Image.Save(Application.StartupPath + "\\" + pathSaved + "unicode_page_" + regionT.ToString("X").ToLower + ".png", System.Drawing.Imaging.ImageFormat.Png)
+            resultpic.Image.Save(Application.StartupPath + "/" + pathSaved + "unicode_page_" + regionT.ToString("X").ToLower + ".png", System.Drawing.Imaging.ImageFormat.Png)
         End If
 
     End Sub
