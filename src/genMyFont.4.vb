@@ -181,6 +181,28 @@ Partial Public Class genMyFont
         resultpic.BackgroundImage = My.Resources._256_c
     End Sub
 
+    Private Sub charBIG5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles charBIG5.CheckedChanged
+        tradFontSel.Enabled = charBIG5.Checked
+        performBtnClick()
+    End Sub
+
+    Private Sub charUnicode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles charUnicode.CheckedChanged
+        uniFontSel.Enabled = charUnicode.Checked
+        performBtnClick()
+    End Sub
+
+    Private Sub charEnglish_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles charEnglish.CheckedChanged
+        produceEnglish = charEnglish.Checked
+    End Sub
+
+    Private Sub checkBold_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBold.CheckedChanged, renderOnlyBasic.CheckedChanged, showEnglish.CheckedChanged
+        performBtnClick()
+    End Sub
+
+    Private Sub labelName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles labelName.Click
+        MessageBox.Show(labelAuthor.Text + labelName.Text + vbCrLf + labelVersion.Text + labelVersionNum.Text, Me.Text)
+    End Sub
+
     Private Sub produceBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles produceBtn.Click
         ' Regenerates the preview first; answering No still leaves that preview in place.
         previewBtn.PerformClick()

@@ -106,6 +106,45 @@ Public Class genMyFontTests
     End Sub
 
     <Fact>
+    Public Sub UncheckingTraditionalDisablesItsFontAndClearsBig5Cells()
+        Using form = OpenForm()
+            form.charBIG5.Checked = False
+            Assert.False(form.tradFontSel.Enabled)
+            Assert.False(CellHasGlyph(form.resultpic.Image, big5Char))
+            Assert.True(CellHasGlyph(form.resultpic.Image, gbChar))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckingOtherUnicodeEnablesItsFontAndDrawsTheRest()
+        Using form = OpenForm()
+            form.charUnicode.Checked = True
+            Assert.True(form.uniFontSel.Enabled)
+            Assert.True(CellHasGlyph(form.resultpic.Image, otherChar))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnglishToggleShowsTheEnglishPageAndBasicOnlyLimitsItsRows()
+        Using form = OpenForm()
+            form.showEnglish.Checked = True
+            Assert.True(CellHasGlyph(form.resultpic.Image, AscW("A")))
+            Assert.False(CellHasGlyph(form.resultpic.Image, gbChar))
+            Assert.False(CellHasGlyph(form.resultpic.Image, &HE9))
+            form.renderOnlyBasic.Checked = False
+            Assert.True(CellHasGlyph(form.resultpic.Image, &HE9))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AuthorNameShowsABoxTitledWithTheWindow()
+        Using form = OpenForm()
+            Dim title = ClickAnswered(form, DialogResult.OK, Sub() form.labelName.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.labelName, {EventArgs.Empty}))
+            Assert.Equal(form.Text, title)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GenerateWritesAsciiAndEveryPageOrNothingWhenAnsweredNo()
         Using form = OpenForm()
             For Each old In OutputFolders()
@@ -121,6 +160,17 @@ Public Class genMyFontTests
                 Dim gbCells = Enumerable.Range(page * 256, 256).Where(Function(c) form.IsGB2312(ChrW(c))).ToList()
                 Assert.True(gbCells.Count = 0 OrElse gbCells.Any(Function(c) CellHasGlyph(img, c)), "page " + page.ToString("x"))
             Next
+            Directory.Delete(Path.GetDirectoryName(folder), True)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GenerateWithEnglishUncheckedWritesNoAscii()
+        Using form = OpenForm()
+            form.charEnglish.Checked = False
+            Dim folder = Generate(form)
+            Assert.Equal(208, Directory.GetFiles(folder, "unicode_page_*.png").Length)
+            Assert.False(File.Exists(Path.Combine(folder, "ascii.png")))
             Directory.Delete(Path.GetDirectoryName(folder), True)
         End Using
     End Sub
