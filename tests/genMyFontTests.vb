@@ -53,13 +53,17 @@ Public Class genMyFontTests
         Return Directory.GetDirectories(Application.StartupPath, "Minecraft字体_*")
     End Function
 
+    Private Shared Sub RemoveOutput()
+        For Each old In OutputFolders()
+            Directory.Delete(old, True)
+        Next
+    End Sub
+
     ''' <summary>
     ''' Clicks 生成, answers Yes, waits until the last page is saved and returns the font folder.
     ''' </summary>
     Private Shared Function Generate(ByVal form As Global.genMyFont.genMyFont) As String
-        For Each old In OutputFolders()
-            Directory.Delete(old, True)
-        Next
+        RemoveOutput()
         ClickAnswered(form, DialogResult.Yes, AddressOf form.produceBtn.PerformClick)
         Dim regionT As FieldInfo = GetType(Global.genMyFont.genMyFont).GetField("regionT", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim deadline As DateTime = Now.AddMinutes(5)
@@ -147,9 +151,7 @@ Public Class genMyFontTests
     <Fact>
     Public Sub GenerateWritesAsciiAndEveryPageOrNothingWhenAnsweredNo()
         Using form = OpenForm()
-            For Each old In OutputFolders()
-                Directory.Delete(old, True)
-            Next
+            RemoveOutput()
             ClickAnswered(form, DialogResult.No, AddressOf form.produceBtn.PerformClick)
             Assert.Empty(OutputFolders())
 
@@ -160,7 +162,7 @@ Public Class genMyFontTests
                 Dim gbCells = Enumerable.Range(page * 256, 256).Where(Function(c) form.IsGB2312(ChrW(c))).ToList()
                 Assert.True(gbCells.Count = 0 OrElse gbCells.Any(Function(c) CellHasGlyph(img, c)), "page " + page.ToString("x"))
             Next
-            Directory.Delete(Path.GetDirectoryName(folder), True)
+            RemoveOutput()
         End Using
     End Sub
 
@@ -171,7 +173,7 @@ Public Class genMyFontTests
             Dim folder = Generate(form)
             Assert.Equal(208, Directory.GetFiles(folder, "unicode_page_*.png").Length)
             Assert.False(File.Exists(Path.Combine(folder, "ascii.png")))
-            Directory.Delete(Path.GetDirectoryName(folder), True)
+            RemoveOutput()
         End Using
     End Sub
 End Class
