@@ -33,19 +33,23 @@ Public Class genMyFontTests
     End Function
 
     ''' <summary>
-    ''' Answers the next message box the form opens, and returns its title.
+    ''' Answers the message box that the click opens, and returns its title. A timer looks for it
+    ''' until it is shown, as the box may not be up yet when the first message is handled.
     ''' </summary>
-    Private Shared Function ClickAnswered(ByVal form As Form, ByVal answer As DialogResult, ByVal click As Action) As String
+    Private Shared Function ClickAnswered(ByVal answer As DialogResult, ByVal click As Action) As String
         Dim title As String = Nothing
-        form.BeginInvoke(New MethodInvoker(Sub()
-                                               For Each box As Form In Application.OpenForms
-                                                   If box.Modal Then
-                                                       title = box.Text
-                                                       box.DialogResult = answer
-                                                   End If
-                                               Next
-                                           End Sub))
-        click()
+        Using answering As New System.Windows.Forms.Timer() With {.Interval = 100}
+            AddHandler answering.Tick, Sub()
+                                           For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                               If box.Modal AndAlso box.Visible Then
+                                                   title = box.Text
+                                                   box.DialogResult = answer
+                                               End If
+                                           Next
+                                       End Sub
+            answering.Start()
+            click()
+        End Using
         Return title
     End Function
 
@@ -64,7 +68,7 @@ Public Class genMyFontTests
     ''' </summary>
     Private Shared Function Generate(ByVal form As Global.genMyFont.genMyFont) As String
         RemoveOutput()
-        ClickAnswered(form, DialogResult.Yes, AddressOf form.produceBtn.PerformClick)
+        ClickAnswered(DialogResult.Yes, AddressOf form.produceBtn.PerformClick)
         Dim regionT As FieldInfo = GetType(Global.genMyFont.genMyFont).GetField("regionT", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim deadline As DateTime = Now.AddMinutes(5)
         Do While CInt(regionT.GetValue(form)) <= 255 AndAlso Now < deadline
@@ -143,7 +147,7 @@ Public Class genMyFontTests
     <Fact>
     Public Sub AuthorNameShowsABoxTitledWithTheWindow()
         Using form = OpenForm()
-            Dim title = ClickAnswered(form, DialogResult.OK, Sub() form.labelName.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.labelName, {EventArgs.Empty}))
+            Dim title = ClickAnswered(DialogResult.OK, Sub() form.labelName.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.labelName, {EventArgs.Empty}))
             Assert.Equal(form.Text, title)
         End Using
     End Sub
@@ -152,7 +156,7 @@ Public Class genMyFontTests
     Public Sub GenerateWritesAsciiAndEveryPageOrNothingWhenAnsweredNo()
         Using form = OpenForm()
             RemoveOutput()
-            ClickAnswered(form, DialogResult.No, AddressOf form.produceBtn.PerformClick)
+            ClickAnswered(DialogResult.No, AddressOf form.produceBtn.PerformClick)
             Assert.Empty(OutputFolders())
 
             Dim folder = Generate(form)
