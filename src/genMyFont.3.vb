@@ -87,28 +87,36 @@ Partial Public Class genMyFont
         e.DrawFocusRectangle()
         ' Each name is shown in its own typeface at 14 pixels, a size that stays the same under
         ' any display scaling. If that family cannot build a regular font, the name is not drawn.
-        e.Graphics.DrawString(fontList.Items(e.Index), New Font(fontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel), System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        Dim itemFont As New Font(fontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
+        e.Graphics.DrawString(fontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        itemFont.Dispose()
     End Sub
 
     Private Sub tradFontList_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles tradFontList.DrawItem
         On Error Resume Next
         e.DrawBackground()
         e.DrawFocusRectangle()
-        e.Graphics.DrawString(tradFontList.Items(e.Index), New Font(tradFontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel), System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        Dim itemFont As New Font(tradFontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
+        e.Graphics.DrawString(tradFontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        itemFont.Dispose()
     End Sub
 
     Private Sub uniFontList_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles uniFontList.DrawItem
         On Error Resume Next
         e.DrawBackground()
         e.DrawFocusRectangle()
-        e.Graphics.DrawString(uniFontList.Items(e.Index), New Font(uniFontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel), System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        Dim itemFont As New Font(uniFontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
+        e.Graphics.DrawString(uniFontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        itemFont.Dispose()
     End Sub
 
     Private Sub fontListEng_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles fontListEng.DrawItem
         On Error Resume Next
         e.DrawBackground()
         e.DrawFocusRectangle()
-        e.Graphics.DrawString(fontListEng.Items(e.Index), New Font(fontListEng.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel), System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        Dim itemFont As New Font(fontListEng.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
+        e.Graphics.DrawString(fontListEng.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        itemFont.Dispose()
     End Sub
 
 End Class
