@@ -15,7 +15,7 @@ Partial Public Class genMyFont
     ''' Each of the four lists holds every installed family in the same order, so one index means
     ''' the same family in all of them.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub genMyFont_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         StringFm.Alignment = StringAlignment.Near
         StringFm.LineAlignment = StringAlignment.Center
 

@@ -35,96 +35,96 @@ Partial Public Class genMyFont
         myFontUni = New Font(uniFontList.Text, Convert.ToSingle(fontSizePtUni.Value), myFontStyle, GraphicsUnit.World, 2)
         myFontEng = New Font(fontListEng.Text, Convert.ToSingle(fontSizePtEng.Value), myFontStyle, GraphicsUnit.World, 2)
 
-        Dim maxw As Integer = 0
+        Dim page As Integer = 0
         If showEnglish.Checked = True Then
-            maxw = 0
+            page = 0
         Else
             ' 94 - 16 = 78, so the preview shows page 0x4E (U+4E00 to U+4EFF); with showEnglish it
             ' shows page 0 instead.
-            maxw = 94 - 16
+            page = 94 - 16
         End If
-        drawPage(maxw, renderOnlyBasic.Checked, charBIG5.Checked, tradFontSel.SelectedIndex, charUnicode.Checked, uniFontSel.SelectedIndex)
+        drawPage(page, renderOnlyBasic.Checked, charBIG5.Checked, tradFontSel.SelectedIndex, charUnicode.Checked, uniFontSel.SelectedIndex)
     End Sub
 
     ''' <summary>
-    ''' Draws page maxw on g and bmp and shows it. The preview passes the state of its controls,
+    ''' Draws the page on g and bmp and shows it. The preview passes the state of its controls,
     ''' the generating threads the values that produceBtn_Click captured.
     ''' </summary>
-    Sub drawPage(ByVal maxw As Integer, ByVal onlyBasic As Boolean, ByVal drawBig5 As Boolean, ByVal big5Sel As Integer, ByVal drawUni As Boolean, ByVal uniSel As Integer)
+    Sub drawPage(ByVal page As Integer, ByVal onlyBasic As Boolean, ByVal drawBig5 As Boolean, ByVal big5Sel As Integer, ByVal drawUni As Boolean, ByVal uniSel As Integer)
         Dim cubeSize As Double
-        g.FillRectangle(brushBlack, 0, 0, resultSize, resultSize)
+        g.FillRectangle(brushGray, 0, 0, resultSize, resultSize)
         ' 512 / 16 = 32 and 256 / 16 = 16 pixels per cell.
         cubeSize = resultSize / 16
         Dim p As Integer = 0
         Dim q As Integer = 0
-        Dim strr As String = ""
-        Dim blockRaise As Integer = 0
+        Dim character As String = ""
+        Dim charOffset As Integer = 0
         ' Runs exactly one page, the one passed in.
-        For h = maxw To maxw
+        For h = page To page
             For p = 0 To 15
                 For q = 0 To 15
                     ' 19968 is 0x4E00 and 78 is 0x4E, so this is h * 256 + p * 16 + q. For
                     ' example, h = 78, p = 1, q = 2 gives U+4E12, and h = 0, p = 4, q = 1 gives
                     ' 65, "A".
-                    strr = ChrW(19968 + (h - 78) * 256 + p * 16 + q)
+                    character = ChrW(19968 + (h - 78) * 256 + p * 16 + q)
                     If h = 0 Then
-                        If strr = "{" Then
+                        If character = "{" Then
                             ' The per-character offsets for these nine characters are added to the
                             ' x position only.
-                            blockRaise = Convert.ToInt32(nud0.Value)
-                        ElseIf strr = "}" Then
-                            blockRaise = Convert.ToInt32(nud1.Value)
-                        ElseIf strr = "[" Then
-                            blockRaise = Convert.ToInt32(nud2.Value)
-                        ElseIf strr = "]" Then
-                            blockRaise = Convert.ToInt32(nud3.Value)
-                        ElseIf strr = "(" Then
-                            blockRaise = Convert.ToInt32(nud4.Value)
-                        ElseIf strr = ")" Then
-                            blockRaise = Convert.ToInt32(nud5.Value)
-                        ElseIf strr = "_" Then
-                            blockRaise = Convert.ToInt32(nud6.Value)
-                        ElseIf strr = "\" Then
-                            blockRaise = Convert.ToInt32(nud7.Value)
-                        ElseIf strr = "j" Then
-                            blockRaise = Convert.ToInt32(nud8.Value)
+                            charOffset = Convert.ToInt32(nud0.Value)
+                        ElseIf character = "}" Then
+                            charOffset = Convert.ToInt32(nud1.Value)
+                        ElseIf character = "[" Then
+                            charOffset = Convert.ToInt32(nud2.Value)
+                        ElseIf character = "]" Then
+                            charOffset = Convert.ToInt32(nud3.Value)
+                        ElseIf character = "(" Then
+                            charOffset = Convert.ToInt32(nud4.Value)
+                        ElseIf character = ")" Then
+                            charOffset = Convert.ToInt32(nud5.Value)
+                        ElseIf character = "_" Then
+                            charOffset = Convert.ToInt32(nud6.Value)
+                        ElseIf character = "\" Then
+                            charOffset = Convert.ToInt32(nud7.Value)
+                        ElseIf character = "j" Then
+                            charOffset = Convert.ToInt32(nud8.Value)
                         Else
-                            blockRaise = 0
+                            charOffset = 0
                         End If
                         If onlyBasic = True Then
                             ' Rows 2 to 7 are code points 0x20 to 0x7F, the printable ASCII range.
                             If p >= 2 And p <= 7 Then
-                                g.DrawString(strr, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + blockRaise, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
+                                g.DrawString(character, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + charOffset, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
                             End If
                         Else
-                            g.DrawString(strr, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + blockRaise, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
+                            g.DrawString(character, myFontEng, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeEng.Value) + charOffset, p * cubeSize + Convert.ToDouble(yOffSetSizeEng.Value), StringFormat.GenericTypographic)
                         End If
                     Else
                         ' GB2312 is tested first, so a character in both sets always uses the main
                         ' font. BIG5 and other characters are drawn only when their box is checked
                         ' and the font index is 0, 1 or 2.
-                        If IsGB2312(strr) Then 'GB2312
-                            g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
-                        ElseIf IsBIG5(strr) Then
+                        If IsGB2312(character) Then 'GB2312
+                            g.DrawString(character, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
+                        ElseIf IsBIG5(character) Then
                             If drawBig5 = True Then
                                 Select Case big5Sel
                                     Case 0
-                                        g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
+                                        g.DrawString(character, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
                                     Case 1
-                                        g.DrawString(strr, myFontTrad, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeTrad.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeTrad.Value), StringFormat.GenericTypographic)
+                                        g.DrawString(character, myFontTrad, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeTrad.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeTrad.Value), StringFormat.GenericTypographic)
                                     Case 2
-                                        g.DrawString(strr, myFontUni, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeUni.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeUni.Value), StringFormat.GenericTypographic)
+                                        g.DrawString(character, myFontUni, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeUni.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeUni.Value), StringFormat.GenericTypographic)
                                 End Select
                             End If
                         Else
                             If drawUni = True Then
                                 Select Case uniSel
                                     Case 0
-                                        g.DrawString(strr, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
+                                        g.DrawString(character, myFont, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSize.Value), p * cubeSize + Convert.ToDouble(yOffSetSize.Value), StringFormat.GenericTypographic)
                                     Case 1
-                                        g.DrawString(strr, myFontTrad, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeTrad.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeTrad.Value), StringFormat.GenericTypographic)
+                                        g.DrawString(character, myFontTrad, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeTrad.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeTrad.Value), StringFormat.GenericTypographic)
                                     Case 2
-                                        g.DrawString(strr, myFontUni, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeUni.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeUni.Value), StringFormat.GenericTypographic)
+                                        g.DrawString(character, myFontUni, brushWhite, q * cubeSize + Convert.ToDouble(xOffSetSizeUni.Value), p * cubeSize + Convert.ToDouble(yOffSetSizeUni.Value), StringFormat.GenericTypographic)
                                 End Select
                             End If
                         End If
@@ -132,7 +132,7 @@ Partial Public Class genMyFont
                 Next
             Next
         Next
-        ' Only pixels exactly DimGray become transparent; the black fill is not that color.
+        ' The DimGray fill becomes transparent; only pixels of exactly that color do.
         bmp.MakeTransparent(Color.DimGray)
         ' saveImage writes whatever this image holds, so a page must be drawn here before it is
         ' saved.
@@ -154,19 +154,19 @@ Partial Public Class genMyFont
     ''' True when the character has a GB2312 code: two bytes, both in A1-FE. Code page 936 is GBK,
     ''' which also encodes characters outside GB2312, so the bytes are checked too.
     ''' </summary>
-    Function IsGB2312(ByVal strr As String) As Boolean
+    Function IsGB2312(ByVal character As String) As Boolean
         Dim gbk As System.Text.Encoding = System.Text.Encoding.GetEncoding(936)
-        Dim code() As Byte = gbk.GetBytes(strr)
-        Return code.Length = 2 AndAlso gbk.GetString(code) = strr AndAlso code(0) >= &HA1 AndAlso code(0) <= &HFE AndAlso code(1) >= &HA1 AndAlso code(1) <= &HFE
+        Dim code() As Byte = gbk.GetBytes(character)
+        Return code.Length = 2 AndAlso gbk.GetString(code) = character AndAlso code(0) >= &HA1 AndAlso code(0) <= &HFE AndAlso code(1) >= &HA1 AndAlso code(1) <= &HFE
     End Function
 
     ''' <summary>
     ''' True when the character has a two-byte Big5 code that decodes back to it.
     ''' </summary>
-    Function IsBIG5(ByVal strr As String) As Boolean
+    Function IsBIG5(ByVal character As String) As Boolean
         Dim big5Code As System.Text.Encoding = System.Text.Encoding.GetEncoding(950)
-        Dim code() As Byte = big5Code.GetBytes(strr)
-        Return code.Length = 2 AndAlso big5Code.GetString(code) = strr
+        Dim code() As Byte = big5Code.GetBytes(character)
+        Return code.Length = 2 AndAlso big5Code.GetString(code) = character
     End Function
 
     Private Sub size512_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles size512.CheckedChanged
@@ -256,7 +256,7 @@ Partial Public Class genMyFont
             ' page threads start.
             engThread.Join()
         End If
-        regionT = 48
+        currentPage = 48
         Dim firstThread = New Thread(AddressOf threadProduce)
 
         ' Not joined, so the handler returns while production continues.
@@ -280,13 +280,13 @@ Partial Public Class genMyFont
     End Sub
 
     ''' <summary>
-    ''' Draws and saves the pages from regionT through 0xFF, one after another, then tells in the
-    ''' preview that generation is done.
+    ''' Draws and saves the pages from currentPage through 0xFF, one after another, then tells in
+    ''' the preview that generation is done.
     ''' </summary>
     Sub threadProduce()
-        Do While regionT <= 255
-            producePage(regionT)
-            regionT += 1
+        Do While currentPage <= 255
+            producePage(currentPage)
+            currentPage += 1
         Loop
         bmp = New Bitmap(resultSize, resultSize)
         g = Graphics.FromImage(bmp)
@@ -298,7 +298,7 @@ Partial Public Class genMyFont
             resultpic.Image.Save(Application.StartupPath + "/" + pathSaved + "ascii.png", System.Drawing.Imaging.ImageFormat.Png)
         Else
             ' The page number is written in lowercase hex, for example 78 gives "4e".
-            resultpic.Image.Save(Application.StartupPath + "/" + pathSaved + "unicode_page_" + regionT.ToString("X").ToLower + ".png", System.Drawing.Imaging.ImageFormat.Png)
+            resultpic.Image.Save(Application.StartupPath + "/" + pathSaved + "unicode_page_" + currentPage.ToString("X").ToLower + ".png", System.Drawing.Imaging.ImageFormat.Png)
         End If
 
     End Sub

@@ -14,16 +14,13 @@ Partial Class genMyFont
     Dim g = Graphics.FromImage(bmp)
     Dim myFont, myFontTrad, myFontUni, myFontEng As Font
     Dim succ As Font
-    ''' <summary>
-    ''' brushBlack paints Color.DimGray, not black.
-    ''' </summary>
-    Dim brushWhite As New SolidBrush(Color.White), brushBlack As New SolidBrush(Color.DimGray)
+    Dim brushWhite As New SolidBrush(Color.White), brushGray As New SolidBrush(Color.DimGray)
     ''' <summary>
     ''' The default of 512 matches the size of the bitmap created above.
     ''' </summary>
     Dim resultSize As Integer = 512, pathSaved As String = ""
     Dim renderingType As System.Drawing.Text.TextRenderingHint
-    Dim regionT As Integer = 161
+    Dim currentPage As Integer = 161
     Dim lineNum As Integer = 0, charNum As Integer = 0, charString As String = ""
     Dim myFontStyle As FontStyle = FontStyle.Regular, StringFm As New StringFormat
     Dim loaded As Boolean = False, big5 As Boolean, unicode As Boolean, big5font As Integer, unicodefont As Integer

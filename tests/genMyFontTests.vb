@@ -69,9 +69,9 @@ Public Class genMyFontTests
     Private Shared Function Generate(ByVal form As Global.genMyFont.genMyFont) As String
         RemoveOutput()
         ClickAnswered(DialogResult.Yes, AddressOf form.produceBtn.PerformClick)
-        Dim regionT As FieldInfo = GetType(Global.genMyFont.genMyFont).GetField("regionT", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim currentPage As FieldInfo = GetType(Global.genMyFont.genMyFont).GetField("currentPage", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim deadline As DateTime = Now.AddMinutes(5)
-        Do While CInt(regionT.GetValue(form)) <= 255 AndAlso Now < deadline
+        Do While CInt(currentPage.GetValue(form)) <= 255 AndAlso Now < deadline
             Application.DoEvents()
             Thread.Sleep(100)
         Loop
