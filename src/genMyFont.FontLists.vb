@@ -88,7 +88,7 @@ Partial Public Class genMyFont
         ' Each name is shown in its own typeface at 14 pixels, a size that stays the same under
         ' any display scaling. If that family cannot build a regular font, the name is not drawn.
         Dim itemFont As New Font(fontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
-        e.Graphics.DrawString(fontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        e.Graphics.DrawString(fontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, e.Bounds, StringFm)
         itemFont.Dispose()
     End Sub
 
@@ -97,7 +97,7 @@ Partial Public Class genMyFont
         e.DrawBackground()
         e.DrawFocusRectangle()
         Dim itemFont As New Font(tradFontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
-        e.Graphics.DrawString(tradFontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        e.Graphics.DrawString(tradFontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, e.Bounds, StringFm)
         itemFont.Dispose()
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public Class genMyFont
         e.DrawBackground()
         e.DrawFocusRectangle()
         Dim itemFont As New Font(uniFontList.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
-        e.Graphics.DrawString(uniFontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        e.Graphics.DrawString(uniFontList.Items(e.Index), itemFont, System.Drawing.Brushes.Black, e.Bounds, StringFm)
         itemFont.Dispose()
     End Sub
 
@@ -115,7 +115,7 @@ Partial Public Class genMyFont
         e.DrawBackground()
         e.DrawFocusRectangle()
         Dim itemFont As New Font(fontListEng.Items(e.Index).ToString(), 14, FontStyle.Regular, GraphicsUnit.Pixel)
-        e.Graphics.DrawString(fontListEng.Items(e.Index), itemFont, System.Drawing.Brushes.Black, New Rectangle(e.Bounds.Left, e.Bounds.Top, e.Bounds.Width, e.Bounds.Height), StringFm)
+        e.Graphics.DrawString(fontListEng.Items(e.Index), itemFont, System.Drawing.Brushes.Black, e.Bounds, StringFm)
         itemFont.Dispose()
     End Sub
 
